@@ -6,7 +6,7 @@ Public Class Form1
         End If
     End Sub
 
-    ' opens a file handed on by a second start of the program
+    ' opens a file named on the command line, of this start or of a second one
     Public Sub StartupNextInstance(ByVal FileName As String)
         If Not IO.File.Exists(FileName) Then Return
         RichTextBox1.Text = IO.File.ReadAllText(FileName)

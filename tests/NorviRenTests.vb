@@ -3,14 +3,15 @@ Public Class NorviRenTests
     <Fact>
     Public Sub Form1_OpensAHandedOnFile_AndIgnoresAPathThatIsNoFile()
         Dim FileName As String = IO.Path.GetTempFileName()
-        IO.File.WriteAllText(FileName, "line one" & vbLf & "line two")
+        Dim Lines As String = "line one" & vbLf & "line two"
+        IO.File.WriteAllText(FileName, Lines)
         Using f As New Form1()
             f.StartupNextInstance(FileName)
-            Assert.Equal("line one" & vbLf & "line two", f.Controls(0).Text)
+            Assert.Equal(Lines, f.Controls(0).Text)
             Assert.Equal(IO.Path.GetFileName(FileName), f.Text)
 
             f.StartupNextInstance(FileName & ".missing")
-            Assert.Equal("line one" & vbLf & "line two", f.Controls(0).Text)
+            Assert.Equal(Lines, f.Controls(0).Text)
             Assert.Equal(IO.Path.GetFileName(FileName), f.Text)
         End Using
         IO.File.Delete(FileName)
