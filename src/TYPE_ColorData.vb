@@ -5,11 +5,11 @@ Imports System.Text.RegularExpressions   ' for Regex
 
 ' COLORS DATA
 ' --------------------------------------------------------------------------------------------------------------------------------------------------------------
+''' <summary>
+''' As a Structure, every assignment copies all the colours, so changing a copy leaves the
+''' original unchanged. Fields left unset stay Color.Empty.
+''' </summary>
 Public Structure TYPE_ColorData ' colors to be selected in options
-    ''' <summary>
-    ''' As a Structure, every assignment copies all the colours, so changing a copy leaves the
-    ''' original unchanged. Fields left unset stay Color.Empty.
-    ''' </summary>
     Public Color_back As Color
     Public Color_text As Color
 
